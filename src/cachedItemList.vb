@@ -1,0 +1,63 @@
+''' <summary>
+''' ExportOptions serves only to locate the Crystal Reports assembly that embeds "report.bmp" for
+''' the toolbox.
+''' </summary>
+<Global.System.Drawing.ToolboxBitmap(GetType(Global.CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedItemList
+    Inherits Global.System.ComponentModel.Component
+    Implements Global.CrystalDecisions.ReportSource.ICachedReport
+
+
+    Public Overridable Function CreateReport() As Global.CrystalDecisions.CrystalReports.Engine.ReportDocument Implements Global.CrystalDecisions.ReportSource.ICachedReport.CreateReport
+
+        ' A fresh ItemList is created per call and given this component's Site, which is Nothing
+        ' outside a container.
+        Dim rpt As New ItemList
+        rpt.Site = Me.Site
+        Return rpt
+
+    End Function
+
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+
+        ' The key does not depend on the request and is always Nothing.
+        Dim key As String = Nothing
+
+        Return key
+
+    End Function
+
+    Dim _IsCacheable As Boolean = True
+    Public Overridable Property IsCacheable() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            Return _IsCacheable
+        End Get
+        Set(ByVal Value As Boolean)
+            _IsCacheable = Value
+        End Set
+    End Property
+
+    Dim _ShareDBLogonInfo As Boolean = False
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            Return _ShareDBLogonInfo
+        End Get
+        Set(ByVal Value As Boolean)
+            _ShareDBLogonInfo = Value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Whatever TimeSpan is assigned, including zero or negative, is kept without validation.
+    ''' </summary>
+    Dim _CacheTimeOut As TimeSpan = Global.CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
+    Public Overridable Property CacheTimeOut() As TimeSpan Implements Global.CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+            Return _CacheTimeOut
+        End Get
+        Set(ByVal Value As TimeSpan)
+            _CacheTimeOut = Value
+        End Set
+    End Property
+
+End Class
