@@ -20,9 +20,7 @@ Partial Public Class EsyPosDataSet
         MyBase.New
         Me.BeginInit
         Me.DataSetName = "EsyPosDataSet"
-        Me.Prefix = ""
         Me.Namespace = "http://tempuri.org/EsyPosDataSet.xsd"
-        Me.EnforceConstraints = true
         Me.tableBarcode = New BarcodeDataTable()
         MyBase.Tables.Add(Me.tableBarcode)
         Me.tableSalesReturn = New SalesReturnDataTable()
