@@ -86,12 +86,35 @@ Partial Public Class EsyPosDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As EsyPosDataSet = CType(MyBase.Clone,EsyPosDataSet)
+        cln.InitVars
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
         stream.Position = 0
         Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
     End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Sub InitVars()
+        Me.tableBarcode = CType(MyBase.Tables("Barcode"),BarcodeDataTable)
+        Me.tableBarcode.InitVars
+        Me.tableSalesReturn = CType(MyBase.Tables("SalesReturn"),SalesReturnDataTable)
+        Me.tableSalesReturn.InitVars
+        Me.tabletbl_supplier = CType(MyBase.Tables("tbl_supplier"),tbl_supplierDataTable)
+        Me.tabletbl_supplier.InitVars
+        Me.tableChartOfAccounts = CType(MyBase.Tables("ChartOfAccounts"),ChartOfAccountsDataTable)
+        Me.tableChartOfAccounts.InitVars
+        Me.tabletbl_Transaction = CType(MyBase.Tables("tbl_Transaction"),tbl_TransactionDataTable)
+        Me.tabletbl_Transaction.InitVars
+    End Sub
     
     '''<summary>
     '''Represents the strongly named DataTable class.

@@ -31,6 +31,18 @@ Public Class EsyPosDataSetTests
     End Sub
 
     <Fact>
+    Public Sub ChangesCopiedOutOfTheSetStandInItsTypedTables()
+        Dim ds As New EsyPosDataSet()
+        ds.SalesReturn.AddSalesReturnRow(7, New Date(2026, 12, 1), "Tea", 2, 20, 31, 4, 10)
+        ds.AcceptChanges()
+        ds.SalesReturn.AddSalesReturnRow(8, New Date(2026, 12, 2), "Rice", 1, 45, 32, 5, 45)
+
+        Dim changes As EsyPosDataSet = ds.GetChanges()
+        Assert.Same(changes.Tables("SalesReturn"), changes.SalesReturn)
+        Assert.Equal(8L, changes.SalesReturn.Single()(changes.SalesReturn.RETURN_IDColumn))
+    End Sub
+
+    <Fact>
     Public Sub RowEventsCarryTheirRowAndAction()
         Dim ds As New EsyPosDataSet()
         Dim seen As New List(Of Tuple(Of String, DataRow, DataRowAction))
